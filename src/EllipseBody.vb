@@ -1,0 +1,4 @@
+Public Class EllipseBody
+    Inherits PhysicalBody
+    Public Width, Height As Double
+End Class

@@ -1,0 +1,2 @@
+Public Class PhysicalBody
+End Class
